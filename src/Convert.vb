@@ -616,12 +616,12 @@ Module Convert
         If FrmMain.OptKm.Checked = True Then
             FrmMain.TxtDistance.Text = Support.Format(distance, "###0.00000")
         ElseIf FrmMain.OptSm.Checked = True Then
-            ' Example: 18.522 km shows as 10.00000.
-            FrmMain.TxtDistance.Text = Support.Format((distance / 1.8522), "###0.00000")
+            ' Example: 18.52 km shows as 10.00000.
+            FrmMain.TxtDistance.Text = Support.Format((distance / 1.852), "###0.00000")
         Else
-            ' Any state other than OptKm or OptSm uses this divisor. Example: 16.9344 km shows as
+            ' Any state other than OptKm or OptSm uses this divisor. Example: 16.09344 km shows as
             ' 10.00000.
-            FrmMain.TxtDistance.Text = Support.Format((distance / 1.69344), "###0.00000")
+            FrmMain.TxtDistance.Text = Support.Format((distance / 1.609344), "###0.00000")
         End If
     End Sub
 
@@ -638,9 +638,9 @@ Module Convert
         ElseIf FrmMain.OptSm.Checked = True Then
             ' Multiplying by the same factor writeDistance divides by keeps distance in
             ' kilometres.
-            distance = Trim(FrmMain.TxtDistance.Text) * 1.8522
+            distance = Trim(FrmMain.TxtDistance.Text) * 1.852
         Else
-            distance = Trim(FrmMain.TxtDistance.Text) * 1.69344
+            distance = Trim(FrmMain.TxtDistance.Text) * 1.609344
         End If
     End Sub
 

@@ -372,7 +372,7 @@ Public Class FrmMain
         value = regStore.readString("distance")
         If value = "" Then value = "0"
         distance = CDbl(value)
-        value = regStore.readString("measure")
+        value = regStore.readString("Measure")
         ' Any other or missing value, including an empty one, falls back to kilometres.
         Select Case value
             Case "sm"
