@@ -1,11 +1,9 @@
 ' Stand-in for Scripting.FileSystemObject, the COM class that writeKoords creates and that is not
 ' to be had here: only what writeKoords calls. CreateObject finds it by its ProgId.
-Imports System.IO
-Imports System.Runtime.InteropServices
 
 Namespace Scripting
 
-    <ProgId("Scripting.FileSystemObject")> _
+    <Runtime.InteropServices.ProgId("Scripting.FileSystemObject")> _
     Public Class FileSystemObject
 
         ''' <summary>
@@ -13,17 +11,17 @@ Namespace Scripting
         ''' in a UTF-8 locale; with overwrite False an existing file is an error.
         ''' </summary>
         Public Function CreateTextFile(ByVal fileName As String, ByVal overwrite As Boolean) As TextStream
-            Dim mode As FileMode = If(overwrite, FileMode.Create, FileMode.CreateNew)
-            Return New TextStream(New StreamWriter(New FileStream(fileName, mode)))
+            Dim mode As IO.FileMode = If(overwrite, IO.FileMode.Create, IO.FileMode.CreateNew)
+            Return New TextStream(New IO.StreamWriter(New IO.FileStream(fileName, mode)))
         End Function
 
     End Class
 
     Public Class TextStream
 
-        Private ReadOnly writer As StreamWriter
+        Private ReadOnly writer As IO.StreamWriter
 
-        Public Sub New(ByVal writer As StreamWriter)
+        Public Sub New(ByVal writer As IO.StreamWriter)
             Me.writer = writer
         End Sub
 

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-Imports Microsoft.Win32
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -21,7 +17,6 @@ Friend NotInheritable Class Gui
         Dim uiThread As New Thread(Sub()
                                        target = New Control()
                                        target.CreateControl()
-                                       Dim handle As IntPtr = target.Handle
                                        made.Set()
                                        Application.Run()
                                    End Sub)
@@ -38,7 +33,7 @@ Friend NotInheritable Class Gui
         End Get
     End Property
 
-    ''' <summary>A new start of the program with the given registry values and name file.</summary>
+    ''' <summary>A first start of the program: no registry values, and the given name file.</summary>
     Public Shared Sub Start(Optional ByVal cfgLines As String() = Nothing)
         Registry.CurrentUser.DeleteSubKeyTree("GeoKoord", False)
         File.Delete(CfgPath)
@@ -72,7 +67,9 @@ Friend NotInheritable Class Gui
                 dup2(saved, 1)
             End Try
         End Using
-        Return File.ReadAllText(capture)
+        Dim text As String = File.ReadAllText(capture)
+        File.Delete(capture)
+        Return text
     End Function
 
     ''' <summary>Runs one of the form's private subs, as its buttons do.</summary>

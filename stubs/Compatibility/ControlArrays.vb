@@ -1,8 +1,5 @@
 ' Stand-in for the control arrays of Microsoft.VisualBasic.Compatibility.VB6, the VB6 compatibility
 ' library that is not to be had here: only what GeoKoord's form calls.
-Imports System.Collections.Generic
-Imports System.ComponentModel
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 
