@@ -128,7 +128,7 @@ Module Orthodrome
         If x = 1 Then
             Arccos = 0
         Else
-            Arccos = Math.Atan(-x / Math.Sqrt(-x * x + 1)) + 2 * Math.Atan(1)
+            Arccos = Math.Atan(-x / Math.Sqrt(Math.Max(-x * x + 1, 0))) + 2 * Math.Atan(1)
         End If
     End Function
 

@@ -54,6 +54,25 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub DueNorthOrSouthKeepsTheLongitudeAndGivesADirection()
+        Gui.Start()
+        Gui.Run(Sub(f)
+                    For Each direction As String In {"180", "0"}
+                        f.TxtDirection.Text = direction
+                        f.TxtDistance.Text = "100"
+                        f._CmdCalc_2.PerformClick()
+                        Assert.Equal(9.74367, pos2East, 5)
+                    Next
+                    f.TxtPos1GC.Text = "N 52 31.560 E 9 44.620"
+                    f._CmdConvert_0.PerformClick()
+                    f.TxtPos2GC.Text = "N 51 31.560 E 9 44.620"
+                    f._CmdConvert_2.PerformClick()
+                    f._CmdCalc_0.PerformClick()
+                    Assert.Equal("180,00002", f.TxtDirection.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HomeIsZeroWhereNoneIsStored()
         Gui.Start()
         Gui.Run(Sub(f)
