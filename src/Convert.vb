@@ -19,6 +19,8 @@ Module Convert
         pos1Nord = tmpL1 + tmpD1 / 60
         ' Only an exact "S" negates. Any other selection, blank included, keeps the value north.
         If FrmMain.Combo1(0).Text = "S" Then pos1Nord = -pos1Nord
+        tmpL1 = 0
+        tmpD1 = 0
         tmpL1 = Trim(FrmMain.TxtGrad2_0(0).Text)
         tmpD1 = Trim(FrmMain.TxtGrad2_1(0).Text)
         pos1East = tmpL1 + tmpD1 / 60
@@ -72,6 +74,8 @@ Module Convert
         Tmpd1 = Trim(FrmMain.TxtGrad1_1(1).Text)
         pos2Nord = Tmpl1 + Tmpd1 / 60
         If FrmMain.Combo1(1).Text = "S" Then pos2Nord = -pos2Nord
+        Tmpl1 = 0
+        Tmpd1 = 0
         Tmpl1 = Trim(FrmMain.TxtGrad2_0(1).Text)
         Tmpd1 = Trim(FrmMain.TxtGrad2_1(1).Text)
         pos2East = Tmpl1 + Tmpd1 / 60
@@ -125,10 +129,10 @@ Module Convert
         ' The trimmed string converts using the current culture. An empty box fails the conversion
         ' and is skipped, so this line leaves pos1Nord unchanged.
         pos1Nord = tmp1
-        If FrmMain.Combo1(2).Text = "S" Then pos1Nord = -(pos1Nord)
+        If FrmMain.Combo1(2).Text = "S" Then pos1Nord = -(tmp1)
         tmp1 = Trim(FrmMain.TxtGrad2_1(2).Text)
         pos1East = tmp1
-        If FrmMain.Combo2(2).Text = "W" Then pos1East = -(pos1East)
+        If FrmMain.Combo2(2).Text = "W" Then pos1East = -(tmp1)
     End Sub
 
     Public Sub writePos1ToDezGrad()
@@ -161,10 +165,10 @@ Module Convert
         Dim tmp1 As String
         tmp1 = Trim(FrmMain.TxtGrad1_1(3).Text)
         pos2Nord = tmp1
-        If FrmMain.Combo1(3).Text = "S" Then pos2Nord = -(pos2Nord)
+        If FrmMain.Combo1(3).Text = "S" Then pos2Nord = -(tmp1)
         tmp1 = Trim(FrmMain.TxtGrad2_1(3).Text)
         pos2East = tmp1
-        If FrmMain.Combo2(3).Text = "W" Then pos2East = -(pos2East)
+        If FrmMain.Combo2(3).Text = "W" Then pos2East = -(tmp1)
     End Sub
 
     Public Sub writePos2ToDezGrad()

@@ -53,7 +53,7 @@ err:
         Exit Sub
 
 err:
-
+        MsgBox("Die Positionen wurden nicht gespeichert:" & CR & name & CR & Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
     Public Function checkIfExist(ByRef key As String) As Integer

@@ -21,7 +21,7 @@ Module Orthodrome
         sinusW = Math.Cos(breite1) * Math.Sin(Data.gamma)
 
         'sinues gleich =0 then division through zero! this operation not allowed
-        If (cosinusW = 0 Or sinusW = 0) Then
+        If (sinusW = 0) Then
             Data.alpha = 0
         Else
             tangensW = cosinusW / sinusW
@@ -36,7 +36,7 @@ Module Orthodrome
         sinusW = Math.Cos(breite2) * Math.Sin(Data.gamma)
 
         'sinues gleich =0 then division through zero! this operation not allowed
-        If (cosinusW = 0 Or sinusW = 0) Then
+        If (sinusW = 0) Then
             Data.beta = 0
         Else
             tangensW = cosinusW / sinusW

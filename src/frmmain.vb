@@ -297,7 +297,7 @@ Public Class FrmMain
             aufruf = aufruf & ",W" & Eastly
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
-        ShellExecute(0, "open", aufruf, 0, 0, 0)
+        ShellExecute(0, "open", aufruf, "", "", 1)
     End Sub
 
     Private Sub CmdInternet2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdInternet2.Click
@@ -342,7 +342,7 @@ Public Class FrmMain
             aufruf = aufruf & ",W" & Eastly
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
-        ShellExecute(0, "open", aufruf, 0, 0, 0)
+        ShellExecute(0, "open", aufruf, "", "", 1)
     End Sub
 
 
@@ -455,7 +455,7 @@ WeiterWeg:
     Private Sub CmdHomepage_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdHomepage.Click
         Dim url As String
         url = CmdHomepage.Text
-        ShellExecute(0, "open", url, 0, 0, 0)
+        ShellExecute(0, "open", url, "", "", 1)
     End Sub
 
     Private Sub CmdExitAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdExitAbout.Click

@@ -72,6 +72,22 @@ Friend NotInheritable Class Gui
         Return text
     End Function
 
+    ''' <summary>The window that the work shows over the form, closed again; Nothing if none.</summary>
+    Public Shared Function Shown(ByVal action As Action(Of FrmMain)) As Form
+        Dim work As IAsyncResult = marshal.BeginInvoke(Sub() action(GeoKoord.My.MyProject.Forms.FrmMain))
+        Dim dialog As Form = Nothing
+        Do Until work.IsCompleted
+            Thread.Sleep(100)
+            marshal.Invoke(Sub()
+                               For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If open IsNot GeoKoord.My.MyProject.Forms.FrmMain Then dialog = open : open.Close()
+                               Next
+                           End Sub)
+        Loop
+        marshal.EndInvoke(work)
+        Return dialog
+    End Function
+
     ''' <summary>Runs one of the form's private subs, as its buttons do.</summary>
     Public Shared Sub CallPrivate(ByVal form As FrmMain, ByVal name As String)
         GetType(FrmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)

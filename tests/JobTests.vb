@@ -69,6 +69,10 @@ Public Class JobTests
                     f._CmdCalc_0.PerformClick()
                     Assert.Equal("306,97105", f.TxtDirection.Text)
                     Assert.Equal("1,95440", f.TxtDistance.Text)
+                    SetDezMin(f, 0, "0", "0", "N", "10", "0", "E")
+                    SetDezMin(f, 1, "0", "0", "N", "11", "0", "E")
+                    f._CmdCalc_0.PerformClick()
+                    Assert.Equal("270,00001", f.TxtDirection.Text)
                 End Sub)
     End Sub
 
@@ -79,6 +83,10 @@ Public Class JobTests
                     f._CmdCalc_1.PerformClick()
                     Assert.Equal("126,95271", f.TxtDirection.Text)
                     Assert.Equal("1,95440", f.TxtDistance.Text)
+                    SetDezMin(f, 0, "0", "0", "N", "10", "0", "E")
+                    SetDezMin(f, 1, "0", "0", "N", "11", "0", "E")
+                    f._CmdCalc_1.PerformClick()
+                    Assert.Equal("89,99999", f.TxtDirection.Text)
                 End Sub)
     End Sub
 
@@ -189,7 +197,7 @@ Public Class JobTests
                                                 f._CmdConvert_1.PerformClick()
                                                 f.CmdInternet1.PerformClick()
                                             End Sub)
-        Assert.Equal("ShellExecute open http://maps.google.de/maps?f=q&hl=de&geocode=&q=" & query & "&ie=UTF8&z=16&iwloc=addr" & vbLf, printed)
+        Assert.Equal("ShellExecute open http://maps.google.de/maps?f=q&hl=de&geocode=&q=" & query & "&ie=UTF8&z=16&iwloc=addr """" """" 1" & vbLf, printed)
     End Sub
 
     <Fact>
@@ -200,7 +208,7 @@ Public Class JobTests
                                                 f._CmdConvert_3.PerformClick()
                                                 f.CmdInternet2.PerformClick()
                                             End Sub)
-        Assert.Equal("ShellExecute open http://maps.google.de/maps?f=q&hl=de&geocode=&q=S34.5,W58.25&ie=UTF8&z=16&iwloc=addr" & vbLf, printed)
+        Assert.Equal("ShellExecute open http://maps.google.de/maps?f=q&hl=de&geocode=&q=S34.5,W58.25&ie=UTF8&z=16&iwloc=addr """" """" 1" & vbLf, printed)
     End Sub
 
     <Fact>
@@ -227,7 +235,7 @@ Public Class JobTests
                                                 f.CmdExitAbout.PerformClick()
                                                 Assert.False(f.Frame8.Visible)
                                             End Sub)
-        Assert.Equal("ShellExecute open WWW.jdoe.example" & vbLf, printed)
+        Assert.Equal("ShellExecute open WWW.jdoe.example """" """" 1" & vbLf, printed)
     End Sub
 
     ''' <summary>
@@ -261,6 +269,9 @@ Public Class JobTests
                     f.CmdPos1OK.PerformClick()
                     Assert.Equal({"47", "16,0000", "N", "11", "23,0000", "E"}, DezMin(f, 0))
                 End Sub)
+        ' A name file that cannot be written is reported, not passed over.
+        Dim unsaved As Form = Gui.Shown(Sub(f) FileHandling.writeKoords(Path.Combine(Gui.CfgPath, "GeoKoord.cfg")))
+        Assert.Equal("GeoKoord", unsaved?.Text)
     End Sub
 
     <Fact>
