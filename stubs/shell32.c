@@ -4,16 +4,11 @@
    and reports success. */
 #include <stdio.h>
 
-static const char *given(const char *text)
-{
-    return text ? text : "";
-}
-
 int ShellExecuteA(int hwnd, const char *operation, const char *file, const char *parameters,
                   const char *directory, int showCmd)
 {
-    printf("ShellExecute %s %s \"%s\" \"%s\" %d\n", operation, file, given(parameters),
-           given(directory), showCmd);
+    printf("ShellExecute %s %s \"%s\" \"%s\" %d\n", operation, file, parameters, directory,
+           showCmd);
     fflush(stdout);
     /* Windows reports success with a value above 32. */
     return 42;
