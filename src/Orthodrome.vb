@@ -5,10 +5,10 @@ Module Orthodrome
     ''' </summary>
     Public Function calcWinkel(ByRef dir As Boolean) As Double
         ' On Error Resume Next
-        Dim breite1 As Double = Data.pos1Nord * 3.141593 / 180 'geographcal Latitude of Point A
-        Dim laenge1 As Double = Data.pos1East * 3.141593 / 180 'geographcal longitude of Point A
-        Dim breite2 As Double = Data.pos2Nord * 3.141593 / 180 'geographcal Latitude of Point B
-        Dim laenge2 As Double = Data.pos2East * 3.141593 / 180 'geographcal longitude of Point B
+        Dim breite1 As Double = Data.pos1Nord * PI / 180 'geographcal Latitude of Point A
+        Dim laenge1 As Double = Data.pos1East * PI / 180 'geographcal longitude of Point A
+        Dim breite2 As Double = Data.pos2Nord * PI / 180 'geographcal Latitude of Point B
+        Dim laenge2 As Double = Data.pos2East * PI / 180 'geographcal longitude of Point B
         Dim sinusW, cosinusW, tangensW As Double
 
         ' Spherical law of cosines: this value is the cosine of the central angle gamma between A
@@ -30,7 +30,7 @@ Module Orthodrome
 
 
         ' Arccos returns 0..pi, so alpha and beta end up in 0..180 degrees before the dir choice.
-        Data.alpha = Data.alpha * 180 / 3.141593
+        Data.alpha = Data.alpha * 180 / PI
 
         cosinusW = (Math.Sin(breite1)) - ((Math.Sin(breite2) * Math.Cos(Data.gamma)))
         sinusW = Math.Cos(breite2) * Math.Sin(Data.gamma)
@@ -44,7 +44,7 @@ Module Orthodrome
         End If
 
 
-        Data.beta = Data.beta * 180 / 3.141593
+        Data.beta = Data.beta * 180 / PI
         If dir Then
             calcWinkel = 360 - Data.alpha
         Else
@@ -53,10 +53,10 @@ Module Orthodrome
     End Function
     Public Function calcDistance() As Double
         ' On Error Resume Next
-        Dim breite1 As Double = Data.pos1Nord * 3.141593 / 180 'geographcal Latitude of Point A
-        Dim laenge1 As Double = Data.pos1East * 3.141593 / 180 'geographcal longitude of Point A
-        Dim breite2 As Double = Data.pos2Nord * 3.141593 / 180 'geographcal Latitude of Point B
-        Dim laenge2 As Double = Data.pos2East * 3.141593 / 180 'geographcal longitude of Point B
+        Dim breite1 As Double = Data.pos1Nord * PI / 180 'geographcal Latitude of Point A
+        Dim laenge1 As Double = Data.pos1East * PI / 180 'geographcal longitude of Point A
+        Dim breite2 As Double = Data.pos2Nord * PI / 180 'geographcal Latitude of Point B
+        Dim laenge2 As Double = Data.pos2East * PI / 180 'geographcal longitude of Point B
         Dim gamma As Double
         Dim sinusW As Double
 
@@ -73,34 +73,34 @@ Module Orthodrome
         Dim gamma, alpha, pos2Nord, breite1, laenge1 As Double
         Dim cosinusW As Double
         ' delta - latitude is the colatitude, the angle measured from the north pole.
-        Dim delta As Double = 90 * 3.141593 / 180
+        Dim delta As Double = 90 * PI / 180
 
 
         gamma = Data.distance / 6370
-        alpha = Data.direction * 3.141593 / 180
-        breite1 = Data.pos1Nord * 3.141593 / 180
-        laenge1 = Data.pos1East * 3.141593 / 180
+        alpha = Data.direction * PI / 180
+        breite1 = Data.pos1Nord * PI / 180
+        laenge1 = Data.pos1East * PI / 180
 
         cosinusW = ((Math.Cos(delta - breite1) * Math.Cos(gamma)) + Math.Sin(delta - breite1) * Math.Sin(gamma) * Math.Cos(alpha))
         ' Example: start at the equator, direction 0, distance 5003 gives gamma = pi/4 and a
         ' latitude of 45.
-        pos2Nord = 90 * 3.141593 / 180 - Arccos(cosinusW)
-        calcPos2Nord = pos2Nord * 180 / 3.141593
+        pos2Nord = 90 * PI / 180 - Arccos(cosinusW)
+        calcPos2Nord = pos2Nord * 180 / PI
 
     End Function
     Public Function calcPos2East() As Double
         ' On Error Resume Next
         Dim gamma, alpha, pos2Nord, pos2East, breite1, laenge1, East As Double
         Dim cosinusW As Double
-        Dim delta As Double = 90 * 3.141593 / 180
+        Dim delta As Double = 90 * PI / 180
 
         gamma = Data.distance / 6370
-        alpha = Data.direction * 3.141593 / 180
-        breite1 = Data.pos1Nord * 3.141593 / 180
-        laenge1 = Data.pos1East * 3.141593 / 180
+        alpha = Data.direction * PI / 180
+        breite1 = Data.pos1Nord * PI / 180
+        laenge1 = Data.pos1East * PI / 180
 
         cosinusW = ((Math.Cos(delta - breite1) * Math.Cos(gamma)) + Math.Sin(delta - breite1) * Math.Sin(gamma) * Math.Cos(alpha))
-        pos2Nord = 90 * 3.141593 / 180 - Arccos(cosinusW)
+        pos2Nord = 90 * PI / 180 - Arccos(cosinusW)
 
         ' A point at a pole makes this product zero, and the longitude offset is then set to 1
         ' radian.
@@ -114,14 +114,14 @@ Module Orthodrome
 
         ' Directions under 180 degrees move east and those from 180 to 360 move west. The result
         ' is not wrapped into -180..180.
-        If (alpha < 3.141593) Then
+        If (alpha < PI) Then
             East = East
-        ElseIf (alpha < 6.283186) Then
+        ElseIf (alpha < 2 * PI) Then
             East = -East
         End If
 
         pos2East = laenge1 + East
-        calcPos2East = pos2East * 180 / 3.141593
+        calcPos2East = pos2East * 180 / PI
     End Function
     Private Function Arccos(ByRef x As Double) As Double
         ' On Error Resume Next
