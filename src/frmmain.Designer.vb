@@ -21,7 +21,7 @@ Partial Class FrmMain
     Public WithEvents CmdHomepage As System.Windows.Forms.Button
     Public WithEvents CmdExitAbout As System.Windows.Forms.Button
     Public WithEvents LabelAbout As System.Windows.Forms.Label
-    Public WithEvents Frame8 As System.Windows.Forms.GroupBox
+    Public WithEvents FrameAbout As System.Windows.Forms.GroupBox
     Public WithEvents ListHelp As System.Windows.Forms.ListBox
     Public WithEvents CmdHelpExit As System.Windows.Forms.Button
     Public WithEvents FrameHelp As System.Windows.Forms.GroupBox
@@ -123,7 +123,7 @@ Partial Class FrmMain
         Me.ComboPos2 = New System.Windows.Forms.ComboBox
         Me.CmdPos1OK = New System.Windows.Forms.Button
         Me.ComboPos1 = New System.Windows.Forms.ComboBox
-        Me.Frame8 = New System.Windows.Forms.GroupBox
+        Me.FrameAbout = New System.Windows.Forms.GroupBox
         Me.CmdHomepage = New System.Windows.Forms.Button
         Me.CmdExitAbout = New System.Windows.Forms.Button
         Me.LabelAbout = New System.Windows.Forms.Label
@@ -195,7 +195,7 @@ Partial Class FrmMain
         Me.TxtGrad2_1 = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
         Me.MainMenu1 = New System.Windows.Forms.MenuStrip
         Me.CmdGeoKoord = New System.Windows.Forms.Button
-        Me.Frame8.SuspendLayout()
+        Me.FrameAbout.SuspendLayout()
         Me.FrameHelp.SuspendLayout()
         Me.Frame6.SuspendLayout()
         Me.Frame5.SuspendLayout()
@@ -454,22 +454,22 @@ Partial Class FrmMain
         Me.ComboPos1.Text = "Home"
         Me.ToolTip1.SetToolTip(Me.ComboPos1, "Beschreibung für Pos 1")
         '
-        'Frame8
+        'FrameAbout
         '
-        Me.Frame8.BackColor = System.Drawing.SystemColors.ActiveBorder
-        Me.Frame8.Controls.Add(Me.CmdHomepage)
-        Me.Frame8.Controls.Add(Me.CmdExitAbout)
-        Me.Frame8.Controls.Add(Me.LabelAbout)
-        Me.Frame8.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Frame8.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Frame8.Location = New System.Drawing.Point(243, 321)
-        Me.Frame8.Name = "Frame8"
-        Me.Frame8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Frame8.Size = New System.Drawing.Size(31, 58)
-        Me.Frame8.TabIndex = 70
-        Me.Frame8.TabStop = False
-        Me.Frame8.Text = "About GeoKoord"
-        Me.Frame8.Visible = False
+        Me.FrameAbout.BackColor = System.Drawing.SystemColors.ActiveBorder
+        Me.FrameAbout.Controls.Add(Me.CmdHomepage)
+        Me.FrameAbout.Controls.Add(Me.CmdExitAbout)
+        Me.FrameAbout.Controls.Add(Me.LabelAbout)
+        Me.FrameAbout.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FrameAbout.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.FrameAbout.Location = New System.Drawing.Point(243, 321)
+        Me.FrameAbout.Name = "FrameAbout"
+        Me.FrameAbout.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.FrameAbout.Size = New System.Drawing.Size(31, 58)
+        Me.FrameAbout.TabIndex = 70
+        Me.FrameAbout.TabStop = False
+        Me.FrameAbout.Text = "About GeoKoord"
+        Me.FrameAbout.Visible = False
         '
         'CmdHomepage
         '
@@ -1415,7 +1415,7 @@ Partial Class FrmMain
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(635, 435)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Frame8)
+        Me.Controls.Add(Me.FrameAbout)
         Me.Controls.Add(Me.FrameHelp)
         Me.Controls.Add(Me.Frame7)
         Me.Controls.Add(Me.Frame6)
@@ -1438,7 +1438,7 @@ Partial Class FrmMain
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Form1"
-        Me.Frame8.ResumeLayout(False)
+        Me.FrameAbout.ResumeLayout(False)
         Me.FrameHelp.ResumeLayout(False)
         Me.Frame6.ResumeLayout(False)
         Me.Frame5.ResumeLayout(False)

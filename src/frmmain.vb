@@ -459,16 +459,16 @@ WeiterWeg:
     End Sub
 
     Private Sub CmdExitAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdExitAbout.Click
-        Frame8.Visible = False
+        FrameAbout.Visible = False
     End Sub
 
     Private Sub CmdGeoKoord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdGeoKoord.Click
         ' Same scheme as the help frame: 5730 x 3345 twips is about 382 x 223 pixels at 96 dpi.
-        Frame8.Height = VB6.TwipsToPixelsY(3345)
-        Frame8.Left = VB6.TwipsToPixelsX(2025)
-        Frame8.Top = VB6.TwipsToPixelsY(1395)
-        Frame8.Width = VB6.TwipsToPixelsX(5730)
-        Frame8.Visible = True
+        FrameAbout.Height = VB6.TwipsToPixelsY(3345)
+        FrameAbout.Left = VB6.TwipsToPixelsX(2025)
+        FrameAbout.Top = VB6.TwipsToPixelsY(1395)
+        FrameAbout.Width = VB6.TwipsToPixelsX(5730)
+        FrameAbout.Visible = True
     End Sub
 
 End Class

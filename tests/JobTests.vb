@@ -230,10 +230,10 @@ Public Class JobTests
         Gui.Start()
         Dim printed As String = Gui.Printed(Sub(f)
                                                 f.CmdGeoKoord.PerformClick()
-                                                Assert.True(f.Frame8.Visible)
+                                                Assert.True(f.FrameAbout.Visible)
                                                 f.CmdHomepage.PerformClick()
                                                 f.CmdExitAbout.PerformClick()
-                                                Assert.False(f.Frame8.Visible)
+                                                Assert.False(f.FrameAbout.Visible)
                                             End Sub)
         Assert.Equal("ShellExecute open WWW.jdoe.example """" """" 1" & vbLf, printed)
     End Sub
