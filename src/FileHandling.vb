@@ -79,27 +79,27 @@ err:
         Dim pointer1 As Integer
         Dim pointer2 As Integer
 
-        Dim teKoord As GeoKoords
+        Dim tmpKoord As GeoKoords
 
         pointer1 = 1
         ' A line needs two semicolons; a missing one makes InStr return 0, Mid then gets a
         ' negative length and the error handler drops the line.
         pointer2 = InStr(pointer1, line, ";")
-        teKoord.key = Trim(Mid(line, pointer1, pointer2 - pointer1))
+        tmpKoord.key = Trim(Mid(line, pointer1, pointer2 - pointer1))
         pointer1 = pointer2 + 1
         pointer2 = InStr(pointer1, line, ";")
         ' Val reads a period as decimal separator in any locale, matching what Str writes, so "
         ' 12.5" gives 12.5 after Trim.
-        teKoord.nord = Val(Trim(Mid(line, pointer1, pointer2 - pointer1)))
+        tmpKoord.nord = Val(Trim(Mid(line, pointer1, pointer2 - pointer1)))
         pointer1 = pointer2
-        teKoord.east = Val(Trim(Mid(line, pointer1 + 1)))
+        tmpKoord.east = Val(Trim(Mid(line, pointer1 + 1)))
 
         'store only new koord
-        If checkIfExist(teKoord.key) = -1 Then
+        If checkIfExist(tmpKoord.key) = -1 Then
             With koord(numOfKoord)
-                .key = teKoord.key
-                .nord = teKoord.nord
-                .east = teKoord.east
+                .key = tmpKoord.key
+                .nord = tmpKoord.nord
+                .east = tmpKoord.east
             End With
             numOfKoord = numOfKoord + 1
 

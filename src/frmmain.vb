@@ -255,8 +255,8 @@ Public Class FrmMain
         Dim aufruf As String
         Dim nord As Double           'alle Parameter positiv darstellen
         Dim east As Double
-        Dim Nordly As String
-        Dim Eastly As String
+        Dim nordText As String
+        Dim eastText As String
         aufruf = ""
         nord = pos1Nord
         east = pos1East
@@ -265,36 +265,36 @@ Public Class FrmMain
         ' The sign is dropped above because the hemisphere goes into the query as N/S or E/W. CStr
         ' follows the current culture, so a decimal comma becomes a point for the URL, e.g. 52,526
         ' gives "52.526".
-        Eastly = Trim(CStr(east))                 'Ziffern aufbereiten
-        Eastly = Replace(Eastly, ",", ".")
-        Nordly = Trim(CStr(nord))
-        Nordly = Replace(Nordly, ",", ".")
+        eastText = Trim(CStr(east))                 'Ziffern aufbereiten
+        eastText = Replace(eastText, ",", ".")
+        nordText = Trim(CStr(nord))
+        nordText = Replace(nordText, ",", ".")
 
         ' A latitude or longitude of exactly 0 matches none of the four cases, so the URL stays
         ' empty and an empty string is opened.
         If (pos1Nord > 0) And (pos1East > 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "N" & Nordly
-            aufruf = aufruf & ",E" & Eastly
+            aufruf = aufruf & "N" & nordText
+            aufruf = aufruf & ",E" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         If (pos1Nord < 0) And (pos1East > 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "S" & Nordly
-            aufruf = aufruf & ",E" & Eastly
+            aufruf = aufruf & "S" & nordText
+            aufruf = aufruf & ",E" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
 
         If (pos1Nord > 0) And (pos1East < 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "N" & Nordly
-            aufruf = aufruf & ",W" & Eastly
+            aufruf = aufruf & "N" & nordText
+            aufruf = aufruf & ",W" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         If (pos1Nord < 0) And (pos1East < 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "S" & Nordly
-            aufruf = aufruf & ",W" & Eastly
+            aufruf = aufruf & "S" & nordText
+            aufruf = aufruf & ",W" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         ShellExecute(0, "open", aufruf, "", "", 1)
@@ -304,42 +304,42 @@ Public Class FrmMain
         Dim aufruf As String
         Dim nord As Double           'alle Parameter positiv darstellen
         Dim east As Double
-        Dim Nordly As String
-        Dim Eastly As String
+        Dim nordText As String
+        Dim eastText As String
 
         aufruf = ""
         nord = pos2Nord
         east = pos2East
         If nord < 0 Then nord = -nord
         If east < 0 Then east = -east
-        Eastly = Trim(CStr(east))                 'Ziffern aufbereiten
-        Eastly = Replace(Eastly, ",", ".")
-        Nordly = Trim(CStr(nord))
-        Nordly = Replace(Nordly, ",", ".")
+        eastText = Trim(CStr(east))                 'Ziffern aufbereiten
+        eastText = Replace(eastText, ",", ".")
+        nordText = Trim(CStr(nord))
+        nordText = Replace(nordText, ",", ".")
 
         If (pos2Nord > 0) And (pos2East > 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "N" & Nordly
-            aufruf = aufruf & ",E" & Eastly
+            aufruf = aufruf & "N" & nordText
+            aufruf = aufruf & ",E" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         If (pos2Nord < 0) And (pos2East > 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "S" & Nordly
-            aufruf = aufruf & ",E" & Eastly
+            aufruf = aufruf & "S" & nordText
+            aufruf = aufruf & ",E" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
 
         If (pos2Nord > 0) And (pos2East < 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "N" & Nordly
-            aufruf = aufruf & ",W" & Eastly
+            aufruf = aufruf & "N" & nordText
+            aufruf = aufruf & ",W" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         If (pos2Nord < 0) And (pos2East < 0) Then
             aufruf = "http://maps.google.de/maps?f=q&hl=de&geocode=&q="
-            aufruf = aufruf & "S" & Nordly
-            aufruf = aufruf & ",W" & Eastly
+            aufruf = aufruf & "S" & nordText
+            aufruf = aufruf & ",W" & eastText
             aufruf = aufruf & "&ie=UTF8&z=16&iwloc=addr"
         End If
         ShellExecute(0, "open", aufruf, "", "", 1)
