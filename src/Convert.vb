@@ -50,18 +50,18 @@ Module Convert
         End If
         ' Longitude is split the same way, and zero writes as "E".
         If pos1East >= 0 Then
-            Dim Tmpl2, Tmpd2 As Double
-            Tmpl2 = Fix(pos1East)
-            Tmpd2 = (pos1East - Tmpl2) * 60
-            FrmMain.TxtGrad2_0(0).Text = Support.Format(Tmpl2, "##0")
-            FrmMain.TxtGrad2_1(0).Text = Support.Format(Tmpd2, "#0.0000")
+            Dim tmpL2, tmpD2 As Double
+            tmpL2 = Fix(pos1East)
+            tmpD2 = (pos1East - tmpL2) * 60
+            FrmMain.TxtGrad2_0(0).Text = Support.Format(tmpL2, "##0")
+            FrmMain.TxtGrad2_1(0).Text = Support.Format(tmpD2, "#0.0000")
             FrmMain.Combo2(0).Text = "E"
         Else
-            Dim Tmpl2, Tmpd2 As Double
-            Tmpl2 = Fix(-pos1East)
-            Tmpd2 = (-pos1East - Tmpl2) * 60
-            FrmMain.TxtGrad2_0(0).Text = Support.Format(Tmpl2, "##0")
-            FrmMain.TxtGrad2_1(0).Text = Support.Format(Tmpd2, "#0.0000")
+            Dim tmpL2, tmpD2 As Double
+            tmpL2 = Fix(-pos1East)
+            tmpD2 = (-pos1East - tmpL2) * 60
+            FrmMain.TxtGrad2_0(0).Text = Support.Format(tmpL2, "##0")
+            FrmMain.TxtGrad2_1(0).Text = Support.Format(tmpD2, "#0.0000")
             FrmMain.Combo2(0).Text = "W"
         End If
     End Sub
@@ -69,16 +69,16 @@ Module Convert
     Public Sub readPos2FromDezMin()
         ' Same as readPos1FromDezMin, but for control index 1 and pos2Nord/pos2East.
         On Error Resume Next
-        Dim Tmpl1, Tmpd1 As Double
-        Tmpl1 = Trim(FrmMain.TxtGrad1_0(1).Text)
-        Tmpd1 = Trim(FrmMain.TxtGrad1_1(1).Text)
-        pos2Nord = Tmpl1 + Tmpd1 / 60
+        Dim tmpL1, tmpD1 As Double
+        tmpL1 = Trim(FrmMain.TxtGrad1_0(1).Text)
+        tmpD1 = Trim(FrmMain.TxtGrad1_1(1).Text)
+        pos2Nord = tmpL1 + tmpD1 / 60
         If FrmMain.Combo1(1).Text = "S" Then pos2Nord = -pos2Nord
-        Tmpl1 = 0
-        Tmpd1 = 0
-        Tmpl1 = Trim(FrmMain.TxtGrad2_0(1).Text)
-        Tmpd1 = Trim(FrmMain.TxtGrad2_1(1).Text)
-        pos2East = Tmpl1 + Tmpd1 / 60
+        tmpL1 = 0
+        tmpD1 = 0
+        tmpL1 = Trim(FrmMain.TxtGrad2_0(1).Text)
+        tmpD1 = Trim(FrmMain.TxtGrad2_1(1).Text)
+        pos2East = tmpL1 + tmpD1 / 60
         If FrmMain.Combo2(1).Text = "W" Then pos2East = -pos2East
     End Sub
 
@@ -86,33 +86,33 @@ Module Convert
         ' Same as writePos1ToDezMin, but for control index 1.
         On Error Resume Next
         If pos2Nord >= 0 Then
-            Dim Tmpl1, Tmpd1 As Double
-            Tmpl1 = Fix(pos2Nord)
-            Tmpd1 = (pos2Nord - Tmpl1) * 60
-            FrmMain.TxtGrad1_0(1).Text = Support.Format(Tmpl1, "##0")
-            FrmMain.TxtGrad1_1(1).Text = Support.Format(Tmpd1, "#0.0000")
+            Dim tmpL1, tmpD1 As Double
+            tmpL1 = Fix(pos2Nord)
+            tmpD1 = (pos2Nord - tmpL1) * 60
+            FrmMain.TxtGrad1_0(1).Text = Support.Format(tmpL1, "##0")
+            FrmMain.TxtGrad1_1(1).Text = Support.Format(tmpD1, "#0.0000")
             FrmMain.Combo1(1).Text = "N"
         Else
-            Dim Tmpl1, Tmpd1 As Double
-            Tmpl1 = Fix(-pos2Nord)
-            Tmpd1 = (-pos2Nord - Tmpl1) * 60
-            FrmMain.TxtGrad1_0(1).Text = Support.Format(Tmpl1, "##0")
-            FrmMain.TxtGrad1_1(1).Text = Support.Format(Tmpd1, "#0.0000")
+            Dim tmpL1, tmpD1 As Double
+            tmpL1 = Fix(-pos2Nord)
+            tmpD1 = (-pos2Nord - tmpL1) * 60
+            FrmMain.TxtGrad1_0(1).Text = Support.Format(tmpL1, "##0")
+            FrmMain.TxtGrad1_1(1).Text = Support.Format(tmpD1, "#0.0000")
             FrmMain.Combo1(1).Text = "S"
         End If
         If pos2East >= 0 Then
-            Dim Tmpl2, Tmpd2 As Double
-            Tmpl2 = Fix(pos2East)
-            Tmpd2 = (pos2East - Tmpl2) * 60
-            FrmMain.TxtGrad2_0(1).Text = Support.Format(Tmpl2, "##0")
-            FrmMain.TxtGrad2_1(1).Text = Support.Format(Tmpd2, "#0.0000")
+            Dim tmpL2, tmpD2 As Double
+            tmpL2 = Fix(pos2East)
+            tmpD2 = (pos2East - tmpL2) * 60
+            FrmMain.TxtGrad2_0(1).Text = Support.Format(tmpL2, "##0")
+            FrmMain.TxtGrad2_1(1).Text = Support.Format(tmpD2, "#0.0000")
             FrmMain.Combo2(1).Text = "E"
         Else
-            Dim Tmpl2, Tmpd2 As Double
-            Tmpl2 = Fix(-pos2East)
-            Tmpd2 = (-pos2East - Tmpl2) * 60
-            FrmMain.TxtGrad2_0(1).Text = Support.Format(Tmpl2, "##0")
-            FrmMain.TxtGrad2_1(1).Text = Support.Format(Tmpd2, "#0.0000")
+            Dim tmpL2, tmpD2 As Double
+            tmpL2 = Fix(-pos2East)
+            tmpD2 = (-pos2East - tmpL2) * 60
+            FrmMain.TxtGrad2_0(1).Text = Support.Format(tmpL2, "##0")
+            FrmMain.TxtGrad2_1(1).Text = Support.Format(tmpD2, "#0.0000")
             FrmMain.Combo2(1).Text = "W"
         End If
     End Sub
