@@ -137,24 +137,19 @@ Module Convert
 
     Public Sub writePos1ToDezGrad()
         On Error Resume Next
-        Dim tmp As String
         If pos1Nord >= 0 Then
             ' Five decimals of a degree resolve roughly 1.1 m of latitude.
-            tmp = Support.Format(pos1Nord, "#0.00000")
-            FrmMain.TxtGrad1_1(2).Text = tmp
+            FrmMain.TxtGrad1_1(2).Text = Support.Format(pos1Nord, "#0.00000")
             FrmMain.Combo1(2).Text = "N"
         Else
-            tmp = Support.Format(-(pos1Nord), "#0.00000")
-            FrmMain.TxtGrad1_1(2).Text = tmp
+            FrmMain.TxtGrad1_1(2).Text = Support.Format(-(pos1Nord), "#0.00000")
             FrmMain.Combo1(2).Text = "S"
         End If
         If pos1East >= 0 Then
-            tmp = Support.Format(pos1East, "#0.00000")
-            FrmMain.TxtGrad2_1(2).Text = tmp
+            FrmMain.TxtGrad2_1(2).Text = Support.Format(pos1East, "#0.00000")
             FrmMain.Combo2(2).Text = "E"
         Else
-            tmp = Support.Format(-(pos1East), "#0.00000")
-            FrmMain.TxtGrad2_1(2).Text = tmp
+            FrmMain.TxtGrad2_1(2).Text = Support.Format(-(pos1East), "#0.00000")
             FrmMain.Combo2(2).Text = "W"
         End If
     End Sub
@@ -174,23 +169,18 @@ Module Convert
     Public Sub writePos2ToDezGrad()
         ' Same as writePos1ToDezGrad, but for control index 3.
         On Error Resume Next
-        Dim tmp As String
         If pos2Nord >= 0 Then
-            tmp = Support.Format(pos2Nord, "#0.00000")
-            FrmMain.TxtGrad1_1(3).Text = tmp
+            FrmMain.TxtGrad1_1(3).Text = Support.Format(pos2Nord, "#0.00000")
             FrmMain.Combo1(3).Text = "N"
         Else
-            tmp = Support.Format(-(pos2Nord), "#0.00000")
-            FrmMain.TxtGrad1_1(3).Text = tmp
+            FrmMain.TxtGrad1_1(3).Text = Support.Format(-(pos2Nord), "#0.00000")
             FrmMain.Combo1(3).Text = "S"
         End If
         If pos2East >= 0 Then
-            tmp = Support.Format(pos2East, "#0.00000")
-            FrmMain.TxtGrad2_1(3).Text = tmp
+            FrmMain.TxtGrad2_1(3).Text = Support.Format(pos2East, "#0.00000")
             FrmMain.Combo2(3).Text = "E"
         Else
-            tmp = Support.Format(-(pos2East), "#0.00000")
-            FrmMain.TxtGrad2_1(3).Text = tmp
+            FrmMain.TxtGrad2_1(3).Text = Support.Format(-(pos2East), "#0.00000")
             FrmMain.Combo2(3).Text = "W"
         End If
     End Sub

@@ -453,9 +453,7 @@ WeiterWeg:
     ''' The button caption is the target, so changing the caption changes which page opens.
     ''' </summary>
     Private Sub CmdHomepage_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdHomepage.Click
-        Dim url As String
-        url = CmdHomepage.Text
-        ShellExecute(0, "open", url, "", "", 1)
+        ShellExecute(0, "open", CmdHomepage.Text, "", "", 1)
     End Sub
 
     Private Sub CmdExitAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdExitAbout.Click
