@@ -70,7 +70,7 @@ Module Orthodrome
     End Function
     Public Function calcPos2Nord() As Double
         ' On Error Resume Next
-        Dim gamma, alpha, pos2Nord, breite1, laenge1 As Double
+        Dim gamma, alpha, pos2Nord, breite1 As Double
         Dim cosinusW As Double
         ' delta - latitude is the colatitude, the angle measured from the north pole.
         Dim delta As Double = 90 * PI / 180
@@ -79,12 +79,11 @@ Module Orthodrome
         gamma = Data.distance / 6370
         alpha = Data.direction * PI / 180
         breite1 = Data.pos1Nord * PI / 180
-        laenge1 = Data.pos1East * PI / 180
 
         cosinusW = ((Math.Cos(delta - breite1) * Math.Cos(gamma)) + Math.Sin(delta - breite1) * Math.Sin(gamma) * Math.Cos(alpha))
         ' Example: start at the equator, direction 0, distance 5003 gives gamma = pi/4 and a
         ' latitude of 45.
-        pos2Nord = 90 * PI / 180 - Arccos(cosinusW)
+        pos2Nord = delta - Arccos(cosinusW)
         calcPos2Nord = pos2Nord * 180 / PI
 
     End Function
@@ -100,7 +99,7 @@ Module Orthodrome
         laenge1 = Data.pos1East * PI / 180
 
         cosinusW = ((Math.Cos(delta - breite1) * Math.Cos(gamma)) + Math.Sin(delta - breite1) * Math.Sin(gamma) * Math.Cos(alpha))
-        pos2Nord = 90 * PI / 180 - Arccos(cosinusW)
+        pos2Nord = delta - Arccos(cosinusW)
 
         ' A point at a pole makes this product zero, and the longitude offset is then set to 1
         ' radian.
